@@ -298,26 +298,8 @@ Public Class sfrmMagneticCard
             TI7.Text = "&H00" : BI7.Text = ""
             TI8.Text = "&H00" : BI8.Text = ""
 
-            If TI1.Text = "" Then
-                M(53) = 0
-            ElseIf TI2.Text = "" Then
-                M(54) = 0
-            ElseIf TI3.Text = "" Then
-                M(55) = 0
-            ElseIf TI4.Text = "" Then
-                M(46) = 0
-            Else
-                M(46) = Val(TI4.Text)
-                If TI5.Text = "" Then
-                    M(60) = 0
-                ElseIf TI6.Text = "" Then
-                    M(61) = 0
-                ElseIf TI7.Text = "" Then
-                    M(62) = 0
-                Else
-                    M(62) = Val(TI7.Text)
-                End If
-            End If
+            M(53) = Val(TI1.Text) : M(54) = Val(TI2.Text) : M(55) = Val(TI3.Text) : M(46) = Val(TI4.Text)
+            M(60) = Val(TI5.Text) : M(61) = Val(TI6.Text) : M(62) = Val(TI7.Text)
             M(59) = Val(TI8.Text)
 
             nModified = True
