@@ -1,0 +1,24 @@
+Public Class TransmitTests
+    <Fact>
+    Public Sub TransmitWritesTheSettingsMemoryIntoTheReader()
+        Dim Reader As String = IO.Path.GetTempFileName()
+        IO.File.Delete(Reader)
+        Environment.SetEnvironmentVariable("IO64_READER_FILE", Reader)
+        Reset()
+        Run(Sub() M(80) = &H2)
+        Icon(3, "Transmit")
+        Click(Function() Page(Of sfrmTransmit).Button1)
+        Assert.Equal("Transmit O.K. ", Answer())
+        Assert.Equal(M, IO.File.ReadAllBytes(Reader))
+    End Sub
+
+    <Fact>
+    Public Sub TransmitWithNoReaderSendsNothing()
+        Environment.SetEnvironmentVariable("IO64_READER_FILE", Nothing)
+        Reset()
+        Icon(3, "Transmit")
+        Click(Function() Page(Of sfrmTransmit).Button1)
+        Assert.StartsWith("No reader answers.", Answer())
+        Assert.Equal(0, Run(Function() Page(Of sfrmTransmit).ProgressBar1.Value))
+    End Sub
+End Class
