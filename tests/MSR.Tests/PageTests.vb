@@ -24,12 +24,12 @@ Public Class PageTests
     End Sub
 
     ''' <summary>
-    ''' Opens the page of the icon, lets choose change it and Accept, and checks the byte at address;
+    ''' Opens the page of the icon in band, lets choose change it and Accept, and checks the byte at address;
     ''' then Default, and checks the factory value there and on the page.
     ''' </summary>
-    Private Sub AcceptThenDefault(Of T As Form)(ByVal caption As String, ByVal choose As Action(Of T), ByVal address As Integer, ByVal chosen As Byte, ByVal factory As Byte, ByVal shown As Func(Of T, Boolean))
+    Private Sub AcceptThenDefault(Of T As Form)(ByVal band As Integer, ByVal caption As String, ByVal choose As Action(Of T), ByVal address As Integer, ByVal chosen As Byte, ByVal factory As Byte, ByVal shown As Func(Of T, Boolean))
         Reset()
-        Icon(IIf(caption = "General Parameter", 2, 1), caption)
+        Icon(band, caption)
         Run(Sub() choose(Page(Of T)))
         Click(Function() Page(Of T).Controls.OfType(Of Button).Single(Function(b) b.Text = "Accept"))
         Assert.Equal(caption & " Setting O.K. ", Answer())
@@ -42,17 +42,17 @@ Public Class PageTests
 
     <Fact>
     Public Sub IntercharacterDelayAcceptAndDefault()
-        AcceptThenDefault(Of sfrmIntercharacterDelay)("Intercharacter Delay", Sub(p) p.RD4.Checked = True, &H29, 5, 0, Function(p) p.RD1.Checked)
+        AcceptThenDefault(Of sfrmIntercharacterDelay)(1, "Intercharacter Delay", Sub(p) p.RD4.Checked = True, &H29, 5, 0, Function(p) p.RD1.Checked)
     End Sub
 
     <Fact>
     Public Sub KeyboardLanguageAcceptAndDefault()
-        AcceptThenDefault(Of sfrmKeyboardLanguage)("Keyboard Language", Sub(p) p.RL3.Checked = True, &H2A, 2, 0, Function(p) p.RL1.Checked)
+        AcceptThenDefault(Of sfrmKeyboardLanguage)(1, "Keyboard Language", Sub(p) p.RL3.Checked = True, &H2A, 2, 0, Function(p) p.RL1.Checked)
     End Sub
 
     <Fact>
     Public Sub GeneralParameterAcceptAndDefault()
-        AcceptThenDefault(Of sfrmGenParameter)("General Parameter", Sub(p)
+        AcceptThenDefault(Of sfrmGenParameter)(2, "General Parameter", Sub(p)
                                                                         p.CG1.Checked = False
                                                                         p.CG3.Checked = True
                                                                     End Sub, &H2B, 6, 3, Function(p) p.CG1.Checked And p.CG2.Checked And Not p.CG3.Checked)
