@@ -8,7 +8,6 @@ Public Class sfrmASC
         InitializeComponent()
         For Code = 0 To &H7F
             Key = New Button
-            Key.Name = "Key" & Code
             Key.Text = HexToRS("&H" & Hex(Code))
             Key.UseMnemonic = False
             Key.Tag = Code
@@ -19,12 +18,12 @@ Public Class sfrmASC
     End Sub
 
     ''' <summary>
-    ''' A pick gives the code in two hex digits and its caption, then closes the chart. Closing it
-    ''' without a pick leaves both as the caller cleared them.
+    ''' A pick gives the code in two hex digits and the button's caption, HexToRS of the code, then
+    ''' closes the chart. Closing it without a pick leaves both as the caller cleared them.
     ''' </summary>
     Private Sub KeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         mKeyA = Hex(sender.Tag).PadLeft(2, "0"c)
-        mKeyB = HexToRS("&H" & mKeyA)
+        mKeyB = sender.Text
         Me.Close()
     End Sub
 End Class
