@@ -43,6 +43,24 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub ClosingWithUnsavedChangesSavesThem()
+        Dim Saved As String = IO.Path.GetTempFileName() & ".msr"
+        Reset()
+        Run(Sub()
+                M(50) = 5
+                nModified = True
+                Menu.SaveFileDialog1.FileName = Saved
+            End Sub)
+        CloseWindow()
+        Assert.Equal("Do you want to save your setting ?(Y/N) ", Answer(DialogResult.Yes))
+        Answer()
+        Assert.Equal("O.K. ", Answer())
+        Assert.True(Menu.IsDisposed)
+        Assert.Equal(M, IO.File.ReadAllBytes(Saved))
+        Assert.Equal(5, M(50))
+    End Sub
+
+    <Fact>
     Public Sub ChartsCaptionEachKindOfCode()
         Assert.Equal({"NUL", "STX", "US", "SP", "A", "~", "DEL", ChrW(&HFF)}, {HexToRS("&H00"), HexToRS("&H02"), HexToRS("&H1F"), HexToRS("&H20"), HexToRS("&H41"), HexToRS("&H7E"), HexToRS("&H7F"), HexToRS("&HFF")})
         Assert.Equal({"", "F1", "F12", "CR", "TAB", "S-TAB", "BS", "ESC", "UP", "DOWN", "LEFT", "RIGHT", "HOME", "END", "PGUP", "PGDN", "INS", "DEL", "SPACE", "a", ""},

@@ -23,6 +23,20 @@ Public Class PageTests
         Assert.Equal("Please change current interface to RS-232 !", Answer())
     End Sub
 
+    <Fact>
+    Public Sub Rs232AcceptStoresBaudDataBitsAndParity()
+        Reset()
+        Run(Sub() mRS232 = True)
+        Icon(1, "RS-232 Setting")
+        Run(Sub()
+                Page(Of sfrmRS232).RB2.Checked = True
+                Page(Of sfrmRS232).RP2.Checked = True
+            End Sub)
+        Click(Function() Page(Of sfrmRS232).Button4)
+        Assert.Equal("RS-232 Setting O.K. ", Answer())
+        Assert.Equal(&H46, M(&H26))
+    End Sub
+
     ''' <summary>
     ''' Opens the page of the icon in band, lets choose change it and Accept, and checks the byte at address;
     ''' then Default, and checks the factory value there and on the page.

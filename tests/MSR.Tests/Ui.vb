@@ -21,7 +21,7 @@ Module Ui
         Program.IsBackground = True
         Program.Start()
         WaitFor(Function()
-                    Menu = Application.OpenForms.OfType(Of frmMenu).FirstOrDefault
+                    Menu = Application.OpenForms.OfType(Of frmMenu).FirstOrDefault(Function(f) Not f.IsDisposed)
                     Return Menu IsNot Nothing AndAlso M.Any(Function(b) b <> 0)
                 End Function, "The window did not open.")
     End Sub
@@ -39,11 +39,11 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Starts the program once, then brings it back to the factory values, with no page or dialog
-    ''' shown and the keyboard interface.
+    ''' Starts the program when its window is not open, then brings it back to the factory values,
+    ''' with no page or dialog shown and the keyboard interface.
     ''' </summary>
     Public Sub Reset()
-        If Menu Is Nothing Then Start()
+        If Menu Is Nothing OrElse Menu.IsDisposed Then Start()
         Failure = Nothing
         Run(Sub()
                 For Each Left As Form In Application.OpenForms.OfType(Of Form).Where(Function(f) f.Modal).ToList
@@ -75,6 +75,13 @@ Module Ui
                                                       Failure = Thrown
                                                   End Try
                                               End Sub))
+    End Sub
+
+    ''' <summary>
+    ''' Closes the window as its close box does, without waiting: closing may ask to save.
+    ''' </summary>
+    Public Sub CloseWindow()
+        Pending = Menu.BeginInvoke(New Action(AddressOf Menu.Close))
     End Sub
 
     ''' <summary>
