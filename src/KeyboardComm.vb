@@ -17,12 +17,12 @@ Module KeyboardComm
 
     'Function for controlling keyboard via the port I/O driver
     Public Sub KeyboardEnable()
-        CmdPortWrite(&HF4)
+        DataPortWrite(&HF4)
         DataPortRead()
     End Sub
 
     Public Sub KeyboardDisable()
-        CmdPortWrite(&HF5)
+        DataPortWrite(&HF5)
         DataPortRead()
     End Sub
 
@@ -56,9 +56,11 @@ Module KeyboardComm
     Public Function ReadByteKBPort() As Byte
         Dim sT As Integer
         sT = My.Computer.Clock.TickCount
-        ' Waits without a time limit until status bits 0, 1, 5, 6 and 7 are clear.
+        ' Waits until status bits 0, 1, 5, 6 and 7 are clear, 500 ms at most from entry.
         Do While CmdPortRead() And &HE3
-            'Nop
+            If My.Computer.Clock.TickCount - sT > 500 Then
+                Return (&HFF)
+            End If
         Loop
         DataPortWrite(&H58)   ' Read Command
         Do While DataPortRead() <> &HA0
@@ -70,7 +72,9 @@ Module KeyboardComm
             End If
         Loop
         Do While CmdPortRead() And &HE3
-            'Nop
+            If My.Computer.Clock.TickCount - sT > 500 Then
+                Return (&HFF)
+            End If
         Loop
         DataPortWrite(&H58)   ' Read Command
         sT = My.Computer.Clock.TickCount ' Fix 500mS for waiting

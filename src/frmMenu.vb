@@ -10,13 +10,16 @@ Public Class frmMenu
     Private outlookBar As OutlookBar = New OutlookBar
 
     ''' <summary>
-    ''' Prompts only when there are unsaved changes. e.Cancel is never set, so the form closes
-    ''' whichever choice is made.
+    ''' Prompts only when there are unsaved changes. The form closes on No, or on Yes once the
+    ''' save has succeeded; Cancel, a cancelled file dialog or a failed save keep it open.
     ''' </summary>
     Private Sub frmMenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Dim mAnswer As MsgBoxResult
         If nModified Then
             'Save current ?
-            If MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Information + MsgBoxStyle.OkCancel) = MsgBoxResult.Yes Then
+            mAnswer = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Information + MsgBoxStyle.OkCancel)
+            e.Cancel = (mAnswer <> MsgBoxResult.No)
+            If mAnswer = MsgBoxResult.Yes Then
                 'Save to current file
                 SaveFileDialog1.Filter = "MSR Data Files(*.msr)|*.msr"
                 If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -26,6 +29,9 @@ Public Class frmMenu
                         If SaveCurrentVal(SaveFileDialog1.FileName) Then
                             MsgBox("O.K. ", MsgBoxStyle.OkOnly, "Save")
                             nModified = False
+                            e.Cancel = False
+                        Else
+                            MsgBox("Data not saved ! ", MsgBoxStyle.Critical, "Save")
                         End If
                     End If
                 Else
@@ -165,9 +171,11 @@ Public Class frmMenu
         End If
     End Sub
     Private Sub PanelEventExit(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim mAnswer As MsgBoxResult
         'End program
         If nModified = False Then End
-        If MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Information + MsgBoxStyle.OkCancel) = MsgBoxResult.Yes Then
+        mAnswer = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Information + MsgBoxStyle.OkCancel)
+        If mAnswer = MsgBoxResult.Yes Then
             'Save to current file
             SaveFileDialog1.Filter = "MSR Data Files(*.msr)|*.msr"
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -177,6 +185,7 @@ Public Class frmMenu
                     If SaveCurrentVal(SaveFileDialog1.FileName) Then
                         MsgBox("O.K. ", MsgBoxStyle.OkOnly, "Save")
                         nModified = False
+                        End 'End program
                     Else
                         MsgBox("Data not saved ! ", MsgBoxStyle.Critical, "Save")
                     End If
@@ -184,7 +193,7 @@ Public Class frmMenu
             Else
                 Exit Sub
             End If
-        Else
+        ElseIf mAnswer = MsgBoxResult.No Then
             MsgBox("Data not saved ! ", MsgBoxStyle.Critical, "Save")
             End 'End program
         End If

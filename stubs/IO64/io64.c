@@ -9,7 +9,8 @@
  * command &H58, which is answered with &HA0 and, when sent again, with the reader's
  * identification &H90. SendB's frames (&H4B, then address high, middle and low and data high and
  * low, each as 48 + value) are written into the file, one byte at the frame's address. With it
- * unset, no reader is there and nothing is answered.
+ * unset, no reader is there and nothing is answered. With IO64_NO_CONTROLLER set, no keyboard
+ * controller is there either: every port reads all ones (&HFF).
  */
 #include <stdio.h>
 #include <stdlib.h>
@@ -42,6 +43,8 @@ unsigned short Inp32(unsigned short port)
 {
     unsigned char reply;
     int i;
+    if (getenv("IO64_NO_CONTROLLER"))
+        return 0xFF;
     if (port != 0x60 || waiting == 0)
         return 0;
     reply = replies[0];

@@ -51,6 +51,26 @@ Public Class FileTests
                 nModified = True
                 Menu.SaveFileDialog1.FileName = Saved
             End Sub)
+        ' Cancel at Exit's or the close's question, or at the file dialog, keeps the window and
+        ' the changes; so does a save that fails (/proc takes no new files).
+        Icon(0, "Exit")
+        Answer(DialogResult.Cancel)
+        Assert.True(StillOpen())
+        CloseWindow()
+        Answer(DialogResult.Cancel)
+        Assert.True(StillOpen())
+        CloseWindow()
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.Cancel)
+        Assert.True(StillOpen())
+        Run(Sub() Menu.SaveFileDialog1.FileName = "/proc/" & IO.Path.GetFileName(Saved))
+        CloseWindow()
+        Answer(DialogResult.Yes)
+        Answer()
+        Assert.Equal("Data not saved ! ", Answer())
+        Assert.True(StillOpen() And nModified)
+
+        Run(Sub() Menu.SaveFileDialog1.FileName = Saved)
         CloseWindow()
         Assert.Equal("Do you want to save your setting ?(Y/N) ", Answer(DialogResult.Yes))
         Answer()

@@ -15,10 +15,14 @@ Public Class TransmitTests
     <Fact>
     Public Sub TransmitWithNoReaderSendsNothing()
         Environment.SetEnvironmentVariable("IO64_READER_FILE", Nothing)
-        Reset()
-        Icon(3, "Transmit")
-        Click(Function() Page(Of sfrmTransmit).Button1)
-        Assert.StartsWith("No reader answers.", Answer())
-        Assert.Equal(0, Run(Function() Page(Of sfrmTransmit).ProgressBar1.Value))
+        ' First with no keyboard controller at all, whose status port reads all ones.
+        For Each NoController As String In {"1", Nothing}
+            Environment.SetEnvironmentVariable("IO64_NO_CONTROLLER", NoController)
+            Reset()
+            Icon(3, "Transmit")
+            Click(Function() Page(Of sfrmTransmit).Button1)
+            Assert.StartsWith("No reader answers.", Answer())
+            Assert.Equal(0, Run(Function() Page(Of sfrmTransmit).ProgressBar1.Value))
+        Next
     End Sub
 End Class

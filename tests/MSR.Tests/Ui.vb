@@ -129,16 +129,24 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Answers the next message box, or accepts the next file dialog, and returns its message.
+    ''' Answers the next message box, or accepts (with Cancel, cancels) the next file dialog, and
+    ''' returns its message.
     ''' </summary>
     Public Function Answer(Optional ByVal reply As DialogResult = DialogResult.OK) As String
         Dim Dialog As Form = Modal()
         Dim Message As FieldInfo = Dialog.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Answer = IIf(Message Is Nothing, Dialog.Text, Message?.GetValue(Dialog))
         Run(Sub()
-                If Message Is Nothing Then CType(Dialog.AcceptButton, Button).PerformClick() Else Dialog.DialogResult = reply
+                If Message Is Nothing Then CType(If(reply = DialogResult.Cancel, Dialog.CancelButton, Dialog.AcceptButton), Button).PerformClick() Else Dialog.DialogResult = reply
             End Sub)
         Settle(Dialog)
+    End Function
+
+    ''' <summary>
+    ''' The window is still open, with no dialog shown.
+    ''' </summary>
+    Public Function StillOpen() As Boolean
+        Return Not Menu.IsDisposed AndAlso Run(Function() Not Application.OpenForms.OfType(Of Form).Any(Function(f) f.Modal AndAlso f.Visible))
     End Function
 
     ''' <summary>
