@@ -146,13 +146,18 @@ Module Ui
     ''' The window is still open, with no dialog shown.
     ''' </summary>
     Public Function StillOpen() As Boolean
-        Return Not Menu.IsDisposed AndAlso Run(Function() Not Application.OpenForms.OfType(Of Form).Any(Function(f) f.Modal AndAlso f.Visible))
+        Return Not Menu.IsDisposed AndAlso Not Run(AddressOf DialogShown)
+    End Function
+
+    ' A modal form (message box, file dialog or chart) is shown; call it on the window's thread.
+    Private Function DialogShown() As Boolean
+        Return Application.OpenForms.OfType(Of Form).Any(Function(f) f.Modal AndAlso f.Visible)
     End Function
 
     ''' <summary>
     ''' Waits until the dialog has closed and the click that opened it has ended or opened another.
     ''' </summary>
     Private Sub Settle(ByVal dialog As Form)
-        WaitFor(Function() Pending.IsCompleted OrElse Run(Function() Not dialog.Visible AndAlso Application.OpenForms.OfType(Of Form).Any(Function(f) f.Modal AndAlso f.Visible)), "The dialog stayed open.")
+        WaitFor(Function() Pending.IsCompleted OrElse Run(Function() Not dialog.Visible AndAlso DialogShown()), "The dialog stayed open.")
     End Sub
 End Module
