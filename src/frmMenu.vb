@@ -17,7 +17,7 @@ Public Class frmMenu
         Dim mAnswer As MsgBoxResult
         If nModified Then
             'Save current ?
-            mAnswer = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Information + MsgBoxStyle.OkCancel)
+            mAnswer = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information)
             e.Cancel = (mAnswer <> MsgBoxResult.No)
             If mAnswer = MsgBoxResult.Yes Then
                 'Save to current file
@@ -174,7 +174,7 @@ Public Class frmMenu
         Dim mAnswer As MsgBoxResult
         'End program
         If nModified = False Then End
-        mAnswer = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Information + MsgBoxStyle.OkCancel)
+        mAnswer = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information)
         If mAnswer = MsgBoxResult.Yes Then
             'Save to current file
             SaveFileDialog1.Filter = "MSR Data Files(*.msr)|*.msr"
