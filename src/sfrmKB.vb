@@ -24,9 +24,9 @@ Public Class sfrmKB
     Private Sub _CKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _CKey_0.Click, _CKey_37.Click, _CKey_36.Click, _CKey_35.Click, _CKey_34.Click, _CKey_33.Click, _CKey_32.Click, _CKey_31.Click, _CKey_30.Click, _CKey_29.Click, _CKey_28.Click, _CKey_38.Click, _CKey_39.Click, _CKey_40.Click, _CKey_24.Click, _CKey_25.Click, _CKey_26.Click, _CKey_27.Click, _CKey_23.Click, _CKey_22.Click, _CKey_21.Click, _CKey_20.Click, _CKey_19.Click, _CKey_18.Click, _CKey_17.Click, _CKey_16.Click, _CKey_15.Click, _CKey_14.Click, _CKey_13.Click, _CKey_12.Click, _CKey_11.Click, _CKey_10.Click, _CKey_9.Click, _CKey_8.Click, _CKey_7.Click, _CKey_6.Click, _CKey_5.Click, _CKey_4.Click, _CKey_3.Click, _CKey_2.Click, _CKey_1.Click, _CKey_71.Click, _CKey_70.Click, _CKey_69.Click, _CKey_68.Click, _CKey_67.Click, _CKey_66.Click, _CKey_65.Click, _CKey_64.Click, _CKey_63.Click, _CKey_62.Click, _CKey_53.Click, _CKey_52.Click, _CKey_51.Click, _CKey_50.Click, _CKey_49.Click, _CKey_48.Click, _CKey_47.Click, _CKey_46.Click, _CKey_45.Click, _CKey_44.Click, _CKey_43.Click, _CKey_42.Click, _CKey_41.Click, _CKey_61.Click, _CKey_60.Click, _CKey_59.Click, _CKey_58.Click, _CKey_57.Click, _CKey_56.Click, _CKey_55.Click, _CKey_54.Click, _CKey_80.Click, _CKey_79.Click, _CKey_78.Click, _CKey_77.Click, _CKey_76.Click, _CKey_75.Click, _CKey_74.Click, _CKey_73.Click, _CKey_72.Click
         ' Shift, Caps, Ctrl and Alt clear this so the dialog stays open for the next key. Any
         ' other key closes the dialog once its code is stored.
-        Dim ShowForm As Boolean = True
+        Dim CloseForm As Boolean = True
         ' Prefixing "&H" turns mKeyA into a hex literal for HexToKB. For example, F10 gives "&HA".
-        Const Ctrl_Code = "&H"
+        Const HexPrefix = "&H"
         Select Case sender.name
             Case "_CKey_0"
                 mKeyA = Hex(27)     'Escape
@@ -147,7 +147,7 @@ Public Class sfrmKB
             Case "_CKey_41"
                 ' Toggling Caps only changes the state and its indicator; no key code is produced.
                 If mCaps Then mCaps = False : CapsOFF() Else mCaps = True : CapsON()
-                ShowForm = False
+                CloseForm = False
             Case "_CKey_42"
                 mKeyB = IIf(mCaps And Not mShift Or mShift And Not mCaps, "A", "a")
                 mKeyA = Hex(Asc(mKeyB))
@@ -189,7 +189,7 @@ Public Class sfrmKB
                 ' The colour is chosen from the old value before the flip below.
                 If Not mShift Then _CKey_54.BackColor = Color.MistyRose : _CKey_65.BackColor = Color.MistyRose Else _CKey_54.BackColor = Color.WhiteSmoke : _CKey_65.BackColor = Color.WhiteSmoke
                 mShift = Not mShift
-                ShowForm = False
+                CloseForm = False
             Case "_CKey_55"
                 mKeyB = IIf(mCaps And Not mShift Or mShift And Not mCaps, "Z", "z")
                 mKeyA = Hex(Asc(mKeyB))
@@ -222,7 +222,7 @@ Public Class sfrmKB
                 mKeyA = Hex(Asc(mKeyB))
             ' Ctrl and Alt do nothing here apart from keeping the dialog open.
             Case "_CKey_66", "_CKey_67", "_CKey_69", "_CKey_70"
-                ShowForm = False
+                CloseForm = False
             Case "_CKey_68"
                 ' The space bar gives "20".
                 mKeyA = Hex(32)     'Space bar
@@ -251,8 +251,8 @@ Public Class sfrmKB
         ' This runs after every case, so any mKeyB set above is always replaced by the HexToKB
         ' result. For Caps, Shift, Ctrl and Alt, mKeyA is not assigned, so the conversion uses
         ' whatever mKeyA already held.
-        mKeyB = HexToKB(Ctrl_Code & mKeyA)
-        If ShowForm Then Me.Close()
+        mKeyB = HexToKB(HexPrefix & mKeyA)
+        If CloseForm Then Me.Close()
     End Sub
 
     ''' <summary>
