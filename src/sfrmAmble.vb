@@ -138,15 +138,11 @@ Public Class sfrmAmble
     End Sub
 
     Private Sub EB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EB1.Click, EB2.Click, EB3.Click, EB4.Click, EB5.Click, EB6.Click, EB7.Click, EB8.Click, EB9.Click, EBA.Click
-        Dim kyLetter As String
-        Dim kyHex As String
         ' Both keys are cleared first so that closing the chart without a choice leaves mKeyB
         ' empty and the slot unchanged.
         mKeyB = "" : mKeyA = ""
         If mRS232 Then sfrmASC.ShowDialog() Else sfrmKB.ShowDialog()
-        ' From the assignments below, mKeyB is the character shown on the button and mKeyA is its
-        ' hex digits.
-        kyLetter = mKeyA : kyHex = mKeyB
+        ' mKeyB is the character shown on the button and mKeyA is its hex digits.
         If mKeyB = "" Then
             Exit Sub
         Else
