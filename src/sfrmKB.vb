@@ -283,7 +283,7 @@ Public Class sfrmKB
         ' mShift was just cleared, so this always sets both Shift buttons to WhiteSmoke.
         If mShift Then _CKey_54.BackColor = Color.MistyRose : _CKey_65.BackColor = Color.MistyRose Else _CKey_54.BackColor = Color.WhiteSmoke : _CKey_65.BackColor = Color.WhiteSmoke
         ' The ASCII Table button is shown only when M(52) And M(64) share at least one set bit.
-        Button1.Visible = IIf((M(52) And M(64)) > 0, True, False)
+        Button1.Visible = (M(52) And M(64)) > 0
     End Sub
 #End Region
 End Class

@@ -19,9 +19,9 @@ Public Class sfrmMagneticCard
 
         ' Data format flags share bytes with other settings: M(4) bit 7 is RD1, M(4) bit 6 is RD2,
         ' and M(32) bit 7 is RD3.
-        RD1.Checked = IIf((M(4) And &H80) = 0, False, True)
-        RD2.Checked = IIf((M(4) And &H40) = 0, False, True)
-        RD3.Checked = IIf((M(32) And &H80) = 0, False, True)
+        RD1.Checked = (M(4) And &H80) <> 0
+        RD2.Checked = (M(4) And &H40) <> 0
+        RD3.Checked = (M(32) And &H80) <> 0
 
         ' The low three bits hold the track order, 0 to 5 in the order of RO1 to RO6. Values 6 and
         ' 7 match no case and leave the radio buttons as they were.
