@@ -4,7 +4,7 @@ Public Class sfrmMagneticCard
     ''' settings memory.
     ''' </summary>
     Private Sub sfrmMagneticCard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Size = MSR.frmMenu.Panel2.Size
+        Me.Size = frmMenu.Panel2.Size
 
         FormRefresh()
 
@@ -15,7 +15,6 @@ Public Class sfrmMagneticCard
     ''' </summary>
     Private Sub FormRefresh()
         Dim T As String
-        Dim P As Byte
 
         ' Data format flags share bytes with other settings: M(4) bit 7 is RD1, M(4) bit 6 is RD2,
         ' and M(32) bit 7 is RD3.
@@ -25,8 +24,7 @@ Public Class sfrmMagneticCard
 
         ' The low three bits hold the track order, 0 to 5 in the order of RO1 to RO6. Values 6 and
         ' 7 match no case and leave the radio buttons as they were.
-        P = M(32) And &H7
-        Select Case P
+        Select Case M(32) And &H7
             Case 0
                 RO1.Checked = True
             Case 1
