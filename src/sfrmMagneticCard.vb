@@ -420,7 +420,7 @@ Public Class sfrmMagneticCard
     ''' A right click clears one character: the caption goes empty and the field becomes "0", which
     ''' Val stores as 0.
     ''' </summary>
-    Private Sub BI1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BI1.MouseDown, BI2.MouseDown, BI3.MouseDown, BI4.MouseDown, BI5.MouseDown, BI6.MouseDown, BI7.MouseDown, BI8.MouseDown
+    Private Sub BI_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BI1.MouseDown, BI2.MouseDown, BI3.MouseDown, BI4.MouseDown, BI5.MouseDown, BI6.MouseDown, BI7.MouseDown, BI8.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             Select Case sender.name
                 Case "BI1"
