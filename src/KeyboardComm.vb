@@ -199,7 +199,7 @@ Module KeyboardComm
     ''' returns False after any failed send.
     ''' </summary>
     Public Function SendB(ByVal mData As Byte, ByVal mAdr As UInt16) As Boolean
-        Dim reByte As Integer
+        Dim mPart As Integer
         Dim sT
 
         sT = My.Computer.Clock.TickCount
@@ -212,24 +212,24 @@ Module KeyboardComm
         End If
         ' Each part is sent as 48 + value. For example, mAdr = &H17F and mData = &HA5 give 49, 55,
         ' 63, 58, 53. The high part is mAdr \ 256, so above &HCFFF the CByte conversion overflows.
-        reByte = Int(mAdr / &H100)   'Send address High byte
-        If OutKeyboardPort(CByte(reByte + 48)) = False Then
+        mPart = Int(mAdr / &H100)   'Send address High byte
+        If OutKeyboardPort(CByte(mPart + 48)) = False Then
             GoTo NeedAbort
         End If
-        reByte = Int((mAdr - reByte * &H100) / 16)   'Send address Middle byte
-        If OutKeyboardPort(CByte(reByte + 48)) = False Then
+        mPart = Int((mAdr - mPart * &H100) / 16)   'Send address Middle byte
+        If OutKeyboardPort(CByte(mPart + 48)) = False Then
             GoTo NeedAbort
         End If
-        reByte = mAdr Mod 16   'Send address Low byte
-        If OutKeyboardPort(CByte(reByte + 48)) = False Then
+        mPart = mAdr Mod 16   'Send address Low byte
+        If OutKeyboardPort(CByte(mPart + 48)) = False Then
             GoTo NeedAbort
         End If
-        reByte = Int(mData / 16)   'Send Data High byte
-        If OutKeyboardPort(CByte(reByte + 48)) = False Then
+        mPart = Int(mData / 16)   'Send Data High byte
+        If OutKeyboardPort(CByte(mPart + 48)) = False Then
             GoTo NeedAbort
         End If
-        reByte = mData Mod 16   'Send Data Low byte
-        If OutKeyboardPort(CByte(reByte + 48)) = False Then
+        mPart = mData Mod 16   'Send Data Low byte
+        If OutKeyboardPort(CByte(mPart + 48)) = False Then
             GoTo NeedAbort
         End If
         GoTo NoAbort
