@@ -43,7 +43,7 @@ Public Class frmMenu
 
     Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim mTemp As String
-        Dim objWMIService, objInstance, IPI As Object
+        Dim objWMIService, objInstance, objInstances As Object
 
         Dim panel1 As IconPanel
         Dim panel2 As IconPanel
@@ -53,9 +53,9 @@ Public Class frmMenu
         ' If WMI returns no Win32_ComputerSystem instance, this default keeps mX64 False.
         mTemp = "x32"
         objWMIService = GetObject("winmgmts:")
-        IPI = objWMIService.InstancesOf("Win32_ComputerSystem")
+        objInstances = objWMIService.InstancesOf("Win32_ComputerSystem")
         ' Only the first instance is read. SystemType starts with "x64" on 64-bit machines.
-        For Each objInstance In IPI
+        For Each objInstance In objInstances
             mTemp = objInstance.SystemType
             Exit For
         Next
