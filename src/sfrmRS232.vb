@@ -1,6 +1,6 @@
 Public Class sfrmRS232
     Private Sub sfrmRS232_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Me.Size() = frmMenu.Panel2.Size
+        Me.Size = frmMenu.Panel2.Size
         FormRefresh()
     End Sub
 
